@@ -66,9 +66,11 @@ Public Class Form1
             Beep()
         End If
         ' A zero term gives no range; the box is reset to the default of 30 and nothing is
-        ' calculated this time.
+        ' calculated this time. Mono raises no TextChanged when the text of the already selected
+        ' item is written back, so i follows the box here.
         If i = 0 Then
             ComboBox1.Text = "30"
+            i = 30
         End If
     End Sub
 
@@ -302,6 +304,7 @@ Public Class Form1
         End If
         If y = 0 Then
             ComboBox2.Text = "30"
+            y = 30
         End If
     End Sub
 
