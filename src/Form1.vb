@@ -311,7 +311,7 @@ Public Class Form1
 #Region "Меню"
 
     Private Sub ВийтиЗПрограмиToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
-        End
+        Me.Close()
     End Sub
 
     Private Sub ПроПрограмуToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAbout.Click

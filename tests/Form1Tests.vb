@@ -192,6 +192,28 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub Exit_EndsTheProgram_AndTheChosenLanguageIsSaved()
+        WindowsApplication1.My.Settings.mnuLanguage = "UA"
+        WindowsApplication1.My.Settings.Save()
+        Dim Timer As New Timer With {.Interval = 200}
+        AddHandler Timer.Tick, Sub()
+                                   Timer.Stop()
+                                   Dim f = CType(Application.OpenForms(0), Form1)
+                                   Ctl(Of ComboBox)(f, "SelectLanguage").SelectedItem = "EN"
+                                   f.mnuExit.PerformClick()
+                               End Sub
+        Timer.Start()
+        ' Ending the process (End) would stop the run with no failure reported.
+        Dim Ended As EventHandler = Sub() Environment.FailFast("Exit ended the test run")
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Ended
+        WindowsApplication1.My.Application.Run({})
+        RemoveHandler AppDomain.CurrentDomain.ProcessExit, Ended
+        Timer.Dispose()
+        WindowsApplication1.My.Settings.Reload()
+        Assert.Equal("EN", WindowsApplication1.My.Settings.mnuLanguage)
+    End Sub
+
+    <Fact>
     Public Sub About_IsInTheChosenLanguage()
         Using f = Shown("EN")
             Assert.Contains("Terms can be set in the range", MessageOf(AddressOf f.mnuAbout.PerformClick))
