@@ -78,7 +78,7 @@ Public Class Form1
     ''' An empty field is copied as a space, so the clipboard text always has the form "start —
     ''' end".
     ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Clipboard.Clear()
         bufer = TextBox1.Text
         bufer1 = TextBox2.Text
@@ -88,14 +88,14 @@ Public Class Form1
         Button1.Focus()
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         MonthCalendar1.SetDate(Today.Date)
         TextBox1.Text = ""
         TextBox2.Text = ""
         Button1.Focus()
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EndProgram_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         End
     End Sub
 
@@ -104,7 +104,7 @@ Public Class Form1
     ''' written in the current short date format, which SetDate reads back. With a negative term it
     ''' is the selected date itself.
     ''' </summary>
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click  '1-е поле - сюда (в календарь 1) передаем данные со 2-го поля
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click  '1-е поле - сюда (в календарь 1) передаем данные со 2-го поля
         If TextBox2.Text <> "" Then
             MonthCalendar1.SetDate(TextBox2.Text)
             TextBox1.Text = ""
@@ -117,7 +117,7 @@ Public Class Form1
     ''' Widens the form to show calendar 2. The globe icon and the language picker move to the new
     ''' right edge. Button10_Click undoes this, and the two sets of coordinates must stay paired.
     ''' </summary>
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Me.Width = 732
         Button6.Focus()
 
@@ -260,14 +260,14 @@ Public Class Form1
         Button6.Focus()
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         MonthCalendar2.SetDate(Today.Date)
         TextBox4.Text = "" '2-е поле
         TextBox3.Text = "" '2-е поле
         Button6.Focus()
     End Sub
 
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click '2-е поле
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click '2-е поле
         Clipboard.Clear()
         bufer = TextBox3.Text
         bufer1 = TextBox4.Text
@@ -281,7 +281,7 @@ Public Class Form1
     ''' Same inclusive-range rule as Button1_Click, using y and calendar 2. For day D and a term of
     ''' 30 the range is D to D+29.
     ''' </summary>
-    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click '2-е поле - Расчет
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click '2-е поле - Расчет
         Txt1 = ComboBox2.Text
         If Txt1 <> "" Then
             ComboBox2.Text = Val(Txt1)
@@ -310,11 +310,11 @@ Public Class Form1
 
 #Region "Меню"
 
-    Private Sub ВийтиЗПрограмиToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
+    Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
         Me.Close()
     End Sub
 
-    Private Sub ПроПрограмуToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAbout.Click
+    Private Sub mnuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAbout.Click
 
 
         ' Only the language shown in SelectLanguage gets a message; with none selected nothing
@@ -375,7 +375,7 @@ Public Class Form1
     ''' CheckOnClick has already toggled Checked before Click fires, so TopMost follows the new
     ''' state.
     ''' </summary>
-    Private Sub ПоверхуВсіхВіконToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAbove.Click
+    Private Sub mnuAbove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAbove.Click
         If mnuAbove.Checked = True Then Me.TopMost = True
         If mnuAbove.Checked = False Then Me.TopMost = False
     End Sub
@@ -384,7 +384,7 @@ Public Class Form1
     ''' <summary>
     ''' Stores the choice in My.Settings so Form1_Load can restore it, then relabels the form.
     ''' </summary>
-    Private Sub ComboBox3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles SelectLanguage.SelectedIndexChanged
+    Private Sub SelectLanguage_SelectedIndexChanged(sender As Object, e As EventArgs) Handles SelectLanguage.SelectedIndexChanged
 
         If SelectLanguage.Text = "UA" Then
             IniFile.Lang = "Ukrainian"
