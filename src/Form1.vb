@@ -8,8 +8,8 @@ Public Class Form1
     ''' The current term of field 1, already limited to -3650..3650. It is set only in
     ''' ComboBox1_TextChanged.
     ''' </summary>
-    Dim i As Double '1-е поле - временное (переменная величина)
-    Dim y As Double '2-е поле - временное (переменная величина)
+    Dim Term1 As Double '1-е поле - временное (переменная величина)
+    Dim Term2 As Double '2-е поле - временное (переменная величина)
     Dim nachalo As Integer '1-е поле - посчитать
     ''' <summary>
     ''' Both calculate buttons share this value. It is only reassigned when the term is non-zero.
@@ -42,35 +42,35 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click '1-е поле - кнопка Расчет
         Txt = ComboBox1.Text
         If Txt <> "" Then
-            ' Writing the number back raises TextChanged, which clamps the term and updates i
+            ' Writing the number back raises TextChanged, which clamps the term and updates Term1
             ' before the checks below. Val drops trailing text, so "45d" becomes 45, and a lone
             ' "-" becomes 0.
             ComboBox1.Text = Val(Txt)
         End If
         ' The offset is one day less than the term (30 gives 29, -30 gives -29) because the start
         ' day is included.
-        If ComboBox1.Text.Length > 0 And i > 0 Then
+        If ComboBox1.Text.Length > 0 And Term1 > 0 Then
             DateInterval = CInt((ComboBox1.Text) - 1)
         End If
-        If ComboBox1.Text.Length > 0 And i < 0 Then
+        If ComboBox1.Text.Length > 0 And Term1 < 0 Then
             DateInterval = CInt((ComboBox1.Text) + 1)
         End If
-        If i > 0 Then
+        If Term1 > 0 Then
             TextBox1.Text = MonthCalendar1.SelectionRange.Start
             TextBox2.Text = MonthCalendar1.SelectionRange.Start.Add(TimeSpan.FromDays(DateInterval)).ToShortDateString 'К сроку прибавляется текущая выбранная дата
             Beep()
         End If
-        If i < 0 Then
+        If Term1 < 0 Then
             TextBox2.Text = MonthCalendar1.SelectionRange.Start
             TextBox1.Text = MonthCalendar1.SelectionRange.Start.Add(TimeSpan.FromDays(DateInterval)).ToShortDateString 'это действует и при отрицательном сроке - вычисляется предыдущая дата
             Beep()
         End If
         ' A zero term gives no range; the box is reset to the default of 30 and nothing is
         ' calculated this time. Mono raises no TextChanged when the text of the already selected
-        ' item is written back, so i follows the box here.
-        If i = 0 Then
+        ' item is written back, so Term1 follows the box here.
+        If Term1 = 0 Then
             ComboBox1.Text = "30"
-            i = 30
+            Term1 = 30
         End If
     End Sub
 
@@ -201,19 +201,19 @@ Public Class Form1
     ''' the corrected value.
     ''' </summary>
     Private Sub ComboBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.TextChanged '1-е поле - ограниченные значения
-        i = Val(ComboBox1.Text) '1-е поле
-        If i < -3650 Then
-            i = -3650
+        Term1 = Val(ComboBox1.Text) '1-е поле
+        If Term1 < -3650 Then
+            Term1 = -3650
             ComboBox1.Text = -3650
         End If
-        If i > 3650 Then
-            i = 3650
+        If Term1 > 3650 Then
+            Term1 = 3650
             ComboBox1.Text = 3650
         End If
         ' Str puts a space before positive numbers, which LTrim removes. A lone "-" is left as
         ' typed, so a negative term can be entered; otherwise it would turn into "0" at once. An
         ' empty box becomes "0".
-        If ComboBox1.Text <> "-" Then ComboBox1.Text = LTrim(Str(i)) '1-е поле
+        If ComboBox1.Text <> "-" Then ComboBox1.Text = LTrim(Str(Term1)) '1-е поле
     End Sub
 
     Private Sub ComboBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox2.KeyPress
@@ -236,16 +236,16 @@ Public Class Form1
     ''' Same limits as ComboBox1_TextChanged, for calendar 2.
     ''' </summary>
     Private Sub ComboBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.TextChanged '2-е поле - ограниченные значения
-        y = Val(ComboBox2.Text) '2-е поле
-        If y < -3650 Then
-            y = -3650
+        Term2 = Val(ComboBox2.Text) '2-е поле
+        If Term2 < -3650 Then
+            Term2 = -3650
             ComboBox2.Text = -3650
         End If
-        If y > 3650 Then
-            y = 3650
+        If Term2 > 3650 Then
+            Term2 = 3650
             ComboBox2.Text = 3650
         End If
-        If ComboBox2.Text <> "-" Then ComboBox2.Text = LTrim(Str(y)) '2-е поле
+        If ComboBox2.Text <> "-" Then ComboBox2.Text = LTrim(Str(Term2)) '2-е поле
     End Sub
 
     ''' <summary>
@@ -278,33 +278,33 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Same inclusive-range rule as Button1_Click, using y and calendar 2. For day D and a term of
-    ''' 30 the range is D to D+29.
+    ''' Same inclusive-range rule as Button1_Click, using Term2 and calendar 2. For day D and a
+    ''' term of 30 the range is D to D+29.
     ''' </summary>
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click '2-е поле - Расчет
         Txt1 = ComboBox2.Text
         If Txt1 <> "" Then
             ComboBox2.Text = Val(Txt1)
         End If
-        If ComboBox2.Text.Length > 0 And y > 0 Then
+        If ComboBox2.Text.Length > 0 And Term2 > 0 Then
             DateInterval = CInt((ComboBox2.Text) - 1)
         End If
-        If ComboBox2.Text.Length > 0 And y < 0 Then
+        If ComboBox2.Text.Length > 0 And Term2 < 0 Then
             DateInterval = CInt((ComboBox2.Text) + 1)
         End If
-        If y > 0 Then
+        If Term2 > 0 Then
             TextBox3.Text = MonthCalendar2.SelectionRange.Start
             TextBox4.Text = MonthCalendar2.SelectionRange.Start.Add(TimeSpan.FromDays(DateInterval)).ToShortDateString 'К сроку прибавляется текущая выбранная дата
             Beep()
         End If
-        If y < 0 Then
+        If Term2 < 0 Then
             TextBox4.Text = MonthCalendar2.SelectionRange.Start
             TextBox3.Text = MonthCalendar2.SelectionRange.Start.Add(TimeSpan.FromDays(DateInterval)).ToShortDateString 'это действует и при отрицательном сроке - вычисляется предыдущая дата
             Beep()
         End If
-        If y = 0 Then
+        If Term2 = 0 Then
             ComboBox2.Text = "30"
-            y = 30
+            Term2 = 30
         End If
     End Sub
 
