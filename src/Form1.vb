@@ -5,8 +5,8 @@
 Public Class Form1
 
     ''' <summary>
-    ''' The current term of field 1, already limited to -3650..3650. It is set only in
-    ''' ComboBox1_TextChanged.
+    ''' The current term of field 1, already limited to -3650..3650. It is set in
+    ''' ComboBox1_TextChanged, and back to 30 in Button1_Click after a zero term.
     ''' </summary>
     Dim Term1 As Double '1-е поле - временное (переменная величина)
     Dim Term2 As Double '2-е поле - временное (переменная величина)
