@@ -1,7 +1,7 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' The jobs of Form1, run on the form shown as the program shows it (Form1_Load included), by
+''' What Form1 does, run on the form shown as the program shows it (Form1_Load included), by
 ''' clicking its buttons and menu items.
 ''' </summary>
 Public Class Form1Tests
