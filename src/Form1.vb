@@ -50,10 +50,10 @@ Public Class Form1
         ' The offset is one day less than the term (30 gives 29, -30 gives -29) because the start
         ' day is included.
         If ComboBox1.Text.Length > 0 And Term1 > 0 Then
-            DateInterval = CInt((ComboBox1.Text) - 1)
+            DateInterval = CInt(ComboBox1.Text - 1)
         End If
         If ComboBox1.Text.Length > 0 And Term1 < 0 Then
-            DateInterval = CInt((ComboBox1.Text) + 1)
+            DateInterval = CInt(ComboBox1.Text + 1)
         End If
         If Term1 > 0 Then
             TextBox1.Text = MonthCalendar1.SelectionRange.Start
@@ -287,10 +287,10 @@ Public Class Form1
             ComboBox2.Text = Val(Txt1)
         End If
         If ComboBox2.Text.Length > 0 And Term2 > 0 Then
-            DateInterval = CInt((ComboBox2.Text) - 1)
+            DateInterval = CInt(ComboBox2.Text - 1)
         End If
         If ComboBox2.Text.Length > 0 And Term2 < 0 Then
-            DateInterval = CInt((ComboBox2.Text) + 1)
+            DateInterval = CInt(ComboBox2.Text + 1)
         End If
         If Term2 > 0 Then
             TextBox3.Text = MonthCalendar2.SelectionRange.Start
